@@ -167,4 +167,45 @@ Partial Public Class frmServer
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    Private Sub frmServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            'read in clients.ini file
+            oINI.LoadFile(Application.StartupPath & "\Clients.ini")
+            ' Clients are numbered from 1 in section order. Each gets the local copy folders that
+            ' frmWebFolder's downloads and offline jobs read and write.
+            For i As Integer = 1 To oINI.Sections.Count
+                cboClients.Items.Add(i.ToString)
+                For Each folderName As String In {"Outbox", "Ordering", "Images", "Settings", "Backup"}
+                    System.IO.Directory.CreateDirectory(Application.StartupPath & "\Client" & i & "\" & folderName)
+                Next
+            Next
+            If cboClients.Items.Count > 0 Then cboClients.SelectedIndex = 0
+        Catch ex As Exception
+            ExLogger("frmServer_Load", Err, ex)
+        End Try
+    End Sub
+
+    Private Sub frmServer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        On Error Resume Next
+        oINI = Nothing
+    End Sub
+
+    Private Sub btnWebFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWebFolder.Click
+        ' With no client listed there is no web folder to open.
+        If cboClients.SelectedItem Is Nothing Then Exit Sub
+        Using frm As New frmWebFolder(cboClients.SelectedItem.ToString)
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub btnSettingsEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSettingsEdit.Click
+        Using frm As New frmClientSettings
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class
