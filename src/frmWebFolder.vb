@@ -466,12 +466,11 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Outbox/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                ' filesOnWeb is a space-joined string that is never reset between folders. The
-                ' delete checks use substring matching, so a local file is kept if its name
-                ' appears anywhere in the string, including inside a longer name or from an
-                ' earlier folder.
-                filesOnWeb &= " " & ftpFile.Filename
+                ' filesOnWeb holds this folder's server names, each closed by a slash, which no
+                ' file name holds, so the checks below match whole names only.
+                filesOnWeb &= ftpFile.Filename & "/"
                 Dim localFile As String = LocalFilePath(Application.StartupPath & "\Client" & iClientID & "\Outbox", ftpFile.Filename)
                 ' Only files missing locally are downloaded, so existing local files are not
                 ' refreshed from the server. Names that LocalFilePath rejects are skipped.
@@ -481,7 +480,7 @@ Public Class frmWebFolder
             Next
             ' Local files whose names do not appear in filesOnWeb are deleted.
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Outbox")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     File.Delete(CurrentFile)
                 End If
             Next
@@ -492,15 +491,16 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Ordering/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
                 Dim localFile As String = LocalFilePath(Application.StartupPath & "\Client" & iClientID & "\Ordering", ftpFile.Filename)
                 If localFile IsNot Nothing AndAlso Not File.Exists(localFile) Then
                     ftpC.Download(ftpFile.FullName, localFile, True)
                 End If
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Ordering")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     File.Delete(CurrentFile)
                 End If
             Next
@@ -511,15 +511,16 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Images/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
                 Dim localFile As String = LocalFilePath(Application.StartupPath & "\Client" & iClientID & "\Images", ftpFile.Filename)
                 If localFile IsNot Nothing AndAlso Not File.Exists(localFile) Then
                     ftpC.Download(ftpFile.FullName, localFile, True)
                 End If
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Images")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     File.Delete(CurrentFile)
                 End If
             Next
@@ -530,15 +531,16 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Settings/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
                 Dim localFile As String = LocalFilePath(Application.StartupPath & "\Client" & iClientID & "\Settings", ftpFile.Filename)
                 If localFile IsNot Nothing AndAlso Not File.Exists(localFile) Then
                     ftpC.Download(ftpFile.FullName, localFile, True)
                 End If
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Settings")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     File.Delete(CurrentFile)
                 End If
             Next
@@ -562,11 +564,12 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Outbox/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Outbox")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     ftpC.Upload(CurrentFile, strRemoteDir & "/Outbox/" & Path.GetFileName(CurrentFile))
                 End If
             Next
@@ -584,11 +587,12 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Ordering/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Ordering")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     ftpC.Upload(CurrentFile, strRemoteDir & "/Ordering/" & Path.GetFileName(CurrentFile))
                 End If
             Next
@@ -604,11 +608,12 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Images/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Images")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     ftpC.Upload(CurrentFile, strRemoteDir & "/Images/" & Path.GetFileName(CurrentFile))
                 End If
             Next
@@ -624,11 +629,12 @@ Public Class frmWebFolder
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Settings/")
             Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
+            filesOnWeb = "/"
             For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                filesOnWeb &= " " & ftpFile.Filename
+                filesOnWeb &= ftpFile.Filename & "/"
             Next
             For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\Settings")
-                If Not filesOnWeb.Contains(Path.GetFileName(CurrentFile)) Then
+                If Not filesOnWeb.Contains("/" & Path.GetFileName(CurrentFile) & "/") Then
                     ftpC.Upload(CurrentFile, strRemoteDir & "/Settings/" & Path.GetFileName(CurrentFile))
                 End If
             Next
