@@ -15,15 +15,15 @@ Friend Module TestSupport
     Friend ReadOnly Folders As String() = {"Outbox", "Ordering", "Images", "Settings", "Backup"}
 
     ''' <summary>
-    ''' Writes Clients.ini beside the program: client n uses passwords(n - 1) and the remote dir
-    ''' /client&lt;n&gt; on host.
+    ''' Writes Clients.ini beside the program: client n uses passwords(n - 1), and all use
+    ''' the remote dir /client1 on host.
     ''' </summary>
     Friend Sub WriteClientsIni(ByVal host As String, ByVal ParamArray passwords As String())
         Dim ini As New Text.StringBuilder
         For i As Integer = 1 To passwords.Length
             ini.AppendLine("[Client" & i & "]")
             ini.AppendLine("ClientName=Client " & i & vbLf & "NetStart=False" & vbLf & "RemoteHost=127.0.0.1" & vbLf & "LocalPort=1502" & vbLf & "RemotePort=1503" & vbLf & "NetSyncStart=False" & vbLf & "NetSyncOption=on software load")
-            ini.AppendLine("NetSyncHostName=" & host & vbLf & "NetSyncRemoteDir=/client" & i & vbLf & "NetSyncUserName=ixdelix")
+            ini.AppendLine("NetSyncHostName=" & host & vbLf & "NetSyncRemoteDir=/client1" & vbLf & "NetSyncUserName=ixdelix")
             ini.AppendLine("NetSyncPassword=" & passwords(i - 1) & vbLf & "NetPassiveMode=True")
         Next
         File.WriteAllText(Path.Combine(ProgramFolder, "Clients.ini"), ini.ToString)
@@ -52,10 +52,10 @@ Friend Module TestSupport
         Return found
     End Function
 
-    Friend Function FindControl(Of T As Control)(ByVal parent As Control) As T
+    Friend Function FindControl(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls
-            If TypeOf c Is T Then Return CType(c, T)
-            Dim inner As T = FindControl(Of T)(c)
+            If TypeOf c Is T AndAlso match(CType(c, T)) Then Return CType(c, T)
+            Dim inner As T = FindControl(c, match)
             If inner IsNot Nothing Then Return inner
         Next
         Return Nothing
