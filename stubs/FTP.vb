@@ -20,14 +20,17 @@ Namespace Global.Utilities.FTP
             oCredentials = New NetworkCredential(user, password)
         End Sub
 
-        Private Function GetResponse(ByVal path As String, ByVal method As String, Optional ByVal renameTo As String = Nothing) As FtpWebResponse
+        Private Function CreateRequest(ByVal path As String, ByVal method As String) As FtpWebRequest
             Dim request As FtpWebRequest = CType(WebRequest.Create(strHost & path), FtpWebRequest)
             request.Method = method
             request.Credentials = oCredentials
             request.UsePassive = UsePassive
             request.KeepAlive = False
-            If renameTo IsNot Nothing Then request.RenameTo = renameTo
-            Return CType(request.GetResponse(), FtpWebResponse)
+            Return request
+        End Function
+
+        Private Function GetResponse(ByVal path As String, ByVal method As String) As FtpWebResponse
+            Return CType(CreateRequest(path, method).GetResponse(), FtpWebResponse)
         End Function
 
         ''' <summary>
@@ -51,7 +54,9 @@ Namespace Global.Utilities.FTP
         End Function
 
         Public Sub FtpRename(ByVal source As String, ByVal target As String)
-            GetResponse(source, WebRequestMethods.Ftp.Rename, target).Close()
+            Dim request As FtpWebRequest = CreateRequest(source, WebRequestMethods.Ftp.Rename)
+            request.RenameTo = target
+            request.GetResponse().Close()
         End Sub
 
         Public Sub FtpDelete(ByVal path As String)
@@ -70,11 +75,7 @@ Namespace Global.Utilities.FTP
         End Sub
 
         Public Sub Upload(ByVal local As String, ByVal remote As String)
-            Dim request As FtpWebRequest = CType(WebRequest.Create(strHost & remote), FtpWebRequest)
-            request.Method = WebRequestMethods.Ftp.UploadFile
-            request.Credentials = oCredentials
-            request.UsePassive = UsePassive
-            request.KeepAlive = False
+            Dim request As FtpWebRequest = CreateRequest(remote, WebRequestMethods.Ftp.UploadFile)
             Using fs As FileStream = File.OpenRead(local), rs As Stream = request.GetRequestStream()
                 fs.CopyTo(rs)
             End Using
