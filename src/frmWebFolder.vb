@@ -49,7 +49,10 @@ Public Class frmWebFolder
             strRemoteDir = oINI.Sections.Item(iClientID - 1).Keys.Item(8).Value
             strRemoteSubDir = "Outbox"
         Catch ex As Exception
-
+            ToolStripStatusLabel1.Text = "Not connected. Client settings error: " & ex.Message
+            ExLogger("frmWebFolder_Connect", Err, ex)
+            Cursor.Current = Cursors.Default
+            Exit Sub
         End Try
         If WebFolderStructure() Then
             ControlsEnable(True)
@@ -261,7 +264,8 @@ Public Class frmWebFolder
                 For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
                     Dim temp As String = ftpFile.FullName()
                     ' Name and extension are split into columns 0 and 1, without the dot. Rename,
-                    ' delete and download rebuild the file name as column 0 & "." & column 1.
+                    ' delete and download rebuild the file name as column 0, then a dot and column 1
+                    ' when there is an extension.
                     Dim strExt As String = Path.GetExtension(temp).Replace(".", "")
                     With lvwWebFileList.Items.Add(Path.GetFileNameWithoutExtension(temp))
                         ' Icon keys are the ImageList names such as "jpg.ico". Any other extension
@@ -330,11 +334,11 @@ Public Class frmWebFolder
                 If eWorkingMode = WorkingMode.Online Then
                     ' Only the first checked item is renamed. The new name keeps the old
                     ' extension.
-                    ftpC.FtpRename(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString _
-                        , strRemoteDir & "/" & strRemoteSubDir & "/" & fileNewName & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString)
+                    ftpC.FtpRename(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) _
+                        , strRemoteDir & "/" & strRemoteSubDir & "/" & fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
                 ElseIf eWorkingMode = WorkingMode.Offline Then
-                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString _
-                        , fileNewName & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString)
+                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) _
+                        , fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
                 End If
                 ToolStripStatusLabel1.Text = "File name successfuly changed!"
             Catch ex As Exception
@@ -357,16 +361,16 @@ Public Class frmWebFolder
         ' whether or not the action failed.
         For li As Integer = 0 To lvwWebFileList.CheckedItems.Count - 1
             Try
-                ToolStripStatusLabel1.Text = "...deleting file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString
+                ToolStripStatusLabel1.Text = "...deleting file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c)
                 Me.Update()
                 If eWorkingMode = WorkingMode.Online Then
-                    ftpC.FtpDelete(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString)
+                    ftpC.FtpDelete(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
                 ElseIf eWorkingMode = WorkingMode.Offline Then
                     ' AllDialogs shows the Windows delete dialogs. If the user cancels, DeleteFile
                     ' throws, and that is reported like any other failure.
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString, FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
                 End If
-                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString & " successfuly deleted!"
+                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) & " successfuly deleted!"
             Catch ex As Exception
                 ToolStripStatusLabel1.Text = "File not deleted. Error: " & ex.Message
                 ExLogger("frmWebFolder_btnFileDelete_Click", Err, ex)
@@ -389,11 +393,11 @@ Public Class frmWebFolder
         Cursor.Current = Cursors.WaitCursor
         For li As Integer = 0 To lvwWebFileList.CheckedItems.Count - 1
             Try
-                ToolStripStatusLabel1.Text = "...downloading file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString
+                ToolStripStatusLabel1.Text = "...downloading file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c)
                 Me.Update()
                 ' The file is saved into the local copy of the same subfolder.
-                ftpC.Download(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString, Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString, False)
-                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & "." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString & " successfuly downloaded!"
+                ftpC.Download(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), False)
+                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) & " successfuly downloaded!"
             Catch ex As Exception
                 ToolStripStatusLabel1.Text = "File not downloaded. Error: " & ex.Message
                 ExLogger("frmWebFolder_btnFileDownload_Click", Err, ex)

@@ -26,12 +26,12 @@ Public Class WebFolderTests
     ''' The list as "name.ext size", sorted.
     ''' </summary>
     Private Function Listed(ByVal form As frmWebFolder) As String()
-        Return form.lvwWebFileList.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "." & i.SubItems(1).Text & " " & i.SubItems(2).Text).OrderBy(Function(n) n).ToArray
+        Return form.lvwWebFileList.Items.Cast(Of ListViewItem).Select(Function(i) (i.Text & "." & i.SubItems(1).Text).TrimEnd("."c) & " " & i.SubItems(2).Text).OrderBy(Function(n) n).ToArray
     End Function
 
     Private Sub CheckFiles(ByVal form As frmWebFolder, ByVal ParamArray fileNames As String())
         For Each item As ListViewItem In form.lvwWebFileList.Items
-            item.Checked = fileNames.Contains(item.Text & "." & item.SubItems(1).Text)
+            item.Checked = fileNames.Contains((item.Text & "." & item.SubItems(1).Text).TrimEnd("."c))
         Next
     End Sub
 
@@ -100,52 +100,52 @@ Public Class WebFolderTests
 
     <Fact>
     Public Sub RenameChangesTheCheckedFileOnlineAndOffline()
-        File.WriteAllText(RemoteFile("Outbox", "report.txt"), "hello")
+        File.WriteAllText(RemoteFile("Outbox", "report"), "hello")
         File.WriteAllText(LocalFile("Outbox", "local.txt"), "local")
         Using form As frmWebFolder = Connect()
-            CheckFiles(form, "report.txt")
+            CheckFiles(form, "report")
             AnswerInputBox(AddressOf form.btnFileRename.PerformClick, "renamed")
-            Assert.Equal({"renamed.txt 5"}, Listed(form))
+            Assert.Equal({"renamed 5"}, Listed(form))
             GoOffline(form)
             CheckFiles(form, "local.txt")
             AnswerInputBox(AddressOf form.btnFileRename.PerformClick, "moved")
             Assert.Equal({"moved.txt 5"}, Listed(form))
         End Using
-        Assert.Equal({"renamed.txt"}, Names(Path.Combine(server.Root, "client1", "Outbox")))
+        Assert.Equal({"renamed"}, Names(Path.Combine(server.Root, "client1", "Outbox")))
         Assert.Equal({"moved.txt"}, Names(Path.Combine(ProgramFolder, "Client1", "Outbox")))
     End Sub
 
     <Fact>
     Public Sub DeleteRemovesTheCheckedFilesOnlineAndOffline()
-        For Each fileName As String In {"a.txt", "b.txt", "keep.txt"}
+        For Each fileName As String In {"a.txt", "b", "keep.txt"}
             File.WriteAllText(RemoteFile("Outbox", fileName), "")
             File.WriteAllText(LocalFile("Outbox", fileName), "")
         Next
         Using form As frmWebFolder = Connect()
-            CheckFiles(form, "a.txt", "b.txt")
+            CheckFiles(form, "a.txt", "b")
             form.btnFileDelete.PerformClick()
             Assert.Equal({"keep.txt 0"}, Listed(form))
             GoOffline(form)
             CheckFiles(form, "a.txt", "keep.txt")
             form.btnFileDelete.PerformClick()
-            Assert.Equal({"b.txt 0"}, Listed(form))
+            Assert.Equal({"b 0"}, Listed(form))
         End Using
         Assert.Equal({"keep.txt"}, Names(Path.Combine(server.Root, "client1", "Outbox")))
-        Assert.Equal({"b.txt"}, Names(Path.Combine(ProgramFolder, "Client1", "Outbox")))
+        Assert.Equal({"b"}, Names(Path.Combine(ProgramFolder, "Client1", "Outbox")))
     End Sub
 
     <Fact>
     Public Sub DownloadCopiesTheCheckedFilesIntoTheLocalCopy()
-        For Each fileName As String In {"a.txt", "b.txt", "c.txt"}
+        For Each fileName As String In {"a.txt", "b.txt", "c"}
             File.WriteAllText(RemoteFile("Images", fileName), fileName)
         Next
         Using form As frmWebFolder = Connect()
             form.rbImages.PerformClick()
-            CheckFiles(form, "a.txt", "c.txt")
+            CheckFiles(form, "a.txt", "c")
             form.btnDownload.PerformClick()
         End Using
-        Assert.Equal({"a.txt", "c.txt"}, Names(Path.Combine(ProgramFolder, "Client1", "Images")))
-        Assert.Equal("c.txt", File.ReadAllText(LocalFile("Images", "c.txt")))
+        Assert.Equal({"a.txt", "c"}, Names(Path.Combine(ProgramFolder, "Client1", "Images")))
+        Assert.Equal("c", File.ReadAllText(LocalFile("Images", "c")))
     End Sub
 
     <Fact>
