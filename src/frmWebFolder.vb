@@ -564,6 +564,7 @@ Public Class frmWebFolder
         ToolStripStatusLabel1.Text = "...uploading files to web"
         Me.Update()
         Dim filesOnWeb As String = ""
+        Dim boolFailed As Boolean = False
         '--- check Outbox
         Try
             Dim ftpDir As FTPdirectory = ftpC.ListDirectoryDetail(strRemoteDir & "/Outbox/")
@@ -586,6 +587,7 @@ Public Class frmWebFolder
             Next
         Catch ex As Exception
             ExLogger("frmWebFolder_btnOffSave_Click", Err, ex)
+            boolFailed = True
         End Try
         '--- check Ordering
         Try
@@ -607,6 +609,7 @@ Public Class frmWebFolder
             Next
         Catch ex As Exception
             ExLogger("frmWebFolder_btnOffSave_Click2", Err, ex)
+            boolFailed = True
         End Try
         '--- check Images
         Try
@@ -628,6 +631,7 @@ Public Class frmWebFolder
             Next
         Catch ex As Exception
             ExLogger("frmWebFolder_btnOffSave_Click3", Err, ex)
+            boolFailed = True
         End Try
         '--- check Settings
         Try
@@ -649,9 +653,10 @@ Public Class frmWebFolder
             Next
         Catch ex As Exception
             ExLogger("frmWebFolder_btnOffSave_Click4", Err, ex)
+            boolFailed = True
         End Try
-        ' This is shown even if a folder step failed and was only logged.
         ToolStripStatusLabel1.Text = "Uploading files complete!"
+        If boolFailed Then ToolStripStatusLabel1.Text = "Uploading files failed. Please try again."
         Me.Update()
         Cursor.Current = Cursors.Default
     End Sub

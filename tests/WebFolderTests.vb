@@ -237,6 +237,16 @@ Public Class WebFolderTests
     End Sub
 
     <Fact>
+    Public Sub OfflineSaveReportsAFolderThatFailed()
+        Using form As frmWebFolder = Connect()
+            GoOffline(form)
+            Directory.Delete(Path.Combine(server.Root, "client1", "Images"))
+            form.btnOffSave.PerformClick()
+            Assert.Equal("Uploading files failed. Please try again.", form.ToolStripStatusLabel1.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CloseClosesTheWebFolder()
         Dim form As frmWebFolder = Connect()
         form.btnClose.PerformClick()
