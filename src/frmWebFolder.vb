@@ -262,12 +262,11 @@ Public Class frmWebFolder
                 lvwWebFileList.BeginUpdate()
                 Dim listDir As System.Collections.Generic.List(Of FTPfileInfo) = ftpDir.GetFiles
                 For Each ftpFile As Utilities.FTP.FTPfileInfo In listDir
-                    Dim temp As String = ftpFile.FullName()
                     ' Name and extension are split into columns 0 and 1, without the dot. Rename,
                     ' delete and download rebuild the file name as column 0, then a dot and column 1
                     ' when there is an extension.
-                    Dim strExt As String = Path.GetExtension(temp).Replace(".", "")
-                    With lvwWebFileList.Items.Add(Path.GetFileNameWithoutExtension(temp))
+                    Dim strExt As String = Path.GetExtension(ftpFile.FullName).Replace(".", "")
+                    With lvwWebFileList.Items.Add(Path.GetFileNameWithoutExtension(ftpFile.FullName))
                         ' Icon keys are the ImageList names such as "jpg.ico". Any other extension
                         ' gets "unk.ico".
                         If ImageList1.Images.ContainsKey(strExt & ".ico") Then
@@ -275,10 +274,8 @@ Public Class frmWebFolder
                         Else
                             .ImageKey = "unk.ico"
                         End If
-                        With .SubItems.Add(strExt)
-                        End With
-                        With .SubItems.Add(ftpFile.Size)
-                        End With
+                        .SubItems.Add(strExt)
+                        .SubItems.Add(ftpFile.Size)
                     End With
                 Next
                 lvwWebFileList.EndUpdate()
@@ -294,18 +291,15 @@ Public Class frmWebFolder
                 strRemoteSubDir = folderName
                 ' The local copy of a folder is Application.StartupPath\Client<id>\<folder>.
                 For Each CurrentFile As String In System.IO.Directory.GetFiles(Application.StartupPath & "\Client" & iClientID & "\" & folderName)
-                    Dim temp As String = CurrentFile
-                    Dim strExt As String = Path.GetExtension(temp).Replace(".", "")
-                    With lvwWebFileList.Items.Add(Path.GetFileNameWithoutExtension(temp))
+                    Dim strExt As String = Path.GetExtension(CurrentFile).Replace(".", "")
+                    With lvwWebFileList.Items.Add(Path.GetFileNameWithoutExtension(CurrentFile))
                         If ImageList1.Images.ContainsKey(strExt & ".ico") Then
                             .ImageKey = strExt & ".ico"
                         Else
                             .ImageKey = "unk.ico"
                         End If
-                        With .SubItems.Add(strExt)
-                        End With
-                        With .SubItems.Add(My.Computer.FileSystem.GetFileInfo(temp).Length)
-                        End With
+                        .SubItems.Add(strExt)
+                        .SubItems.Add(My.Computer.FileSystem.GetFileInfo(CurrentFile).Length)
                     End With
                 Next
                 ToolStripStatusLabel1.Text = "Folder reading ok. Files are listed."
