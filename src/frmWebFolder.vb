@@ -416,18 +416,18 @@ Public Class frmWebFolder
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
             Cursor.Current = Cursors.WaitCursor
             ' Each file is handled on its own, so one failure does not stop the rest.
-            For Each tempvariable As String In ofd.FileNames
+            For Each selectedFile As String In ofd.FileNames
                 Try
-                    ToolStripStatusLabel1.Text = "...uploading file: " & System.IO.Path.GetFileName(tempvariable)
+                    ToolStripStatusLabel1.Text = "...uploading file: " & System.IO.Path.GetFileName(selectedFile)
                     Me.Update()
                     If eWorkingMode = WorkingMode.Online Then
-                        ftpC.Upload(tempvariable, strRemoteDir & "/" & strRemoteSubDir & "/" & System.IO.Path.GetFileName(tempvariable))
+                        ftpC.Upload(selectedFile, strRemoteDir & "/" & strRemoteSubDir & "/" & System.IO.Path.GetFileName(selectedFile))
                     ElseIf eWorkingMode = WorkingMode.Offline Then
                         ' File.Copy without overwrite throws if the file already exists locally.
                         ' That is reported as a failed upload.
-                        File.Copy(tempvariable, Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "/" & System.IO.Path.GetFileName(tempvariable))
+                        File.Copy(selectedFile, Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "/" & System.IO.Path.GetFileName(selectedFile))
                     End If
-                    ToolStripStatusLabel1.Text = "File: " & System.IO.Path.GetFileName(tempvariable) & " successfuly uploaded!"
+                    ToolStripStatusLabel1.Text = "File: " & System.IO.Path.GetFileName(selectedFile) & " successfuly uploaded!"
                 Catch ex As Exception
                     ToolStripStatusLabel1.Text = "File not uploaded. Error: " & ex.Message
                     ExLogger("frmWebFolder_btnUpload_Click", Err, ex)
