@@ -328,11 +328,11 @@ Public Class frmWebFolder
                 If eWorkingMode = WorkingMode.Online Then
                     ' Only the first checked item is renamed. The new name keeps the old
                     ' extension.
-                    ftpC.FtpRename(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) _
-                        , strRemoteDir & "/" & strRemoteSubDir & "/" & fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
+                    ftpC.FtpRename(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c) _
+                        , strRemoteDir & "/" & strRemoteSubDir & "/" & fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c))
                 ElseIf eWorkingMode = WorkingMode.Offline Then
-                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) _
-                        , fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
+                    My.Computer.FileSystem.RenameFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c) _
+                        , fileNewName & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c))
                 End If
                 ToolStripStatusLabel1.Text = "File name successfuly changed!"
             Catch ex As Exception
@@ -355,16 +355,16 @@ Public Class frmWebFolder
         ' whether or not the action failed.
         For li As Integer = 0 To lvwWebFileList.CheckedItems.Count - 1
             Try
-                ToolStripStatusLabel1.Text = "...deleting file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c)
+                ToolStripStatusLabel1.Text = "...deleting file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c)
                 Me.Update()
                 If eWorkingMode = WorkingMode.Online Then
-                    ftpC.FtpDelete(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c))
+                    ftpC.FtpDelete(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c))
                 ElseIf eWorkingMode = WorkingMode.Offline Then
                     ' AllDialogs shows the Windows delete dialogs. If the user cancels, DeleteFile
                     ' throws, and that is reported like any other failure.
-                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
+                    My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c), FileIO.UIOption.AllDialogs, FileIO.RecycleOption.DeletePermanently)
                 End If
-                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) & " successfuly deleted!"
+                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c) & " successfuly deleted!"
             Catch ex As Exception
                 ToolStripStatusLabel1.Text = "File not deleted. Error: " & ex.Message
                 ExLogger("frmWebFolder_btnFileDelete_Click", Err, ex)
@@ -387,11 +387,11 @@ Public Class frmWebFolder
         Cursor.Current = Cursors.WaitCursor
         For li As Integer = 0 To lvwWebFileList.CheckedItems.Count - 1
             Try
-                ToolStripStatusLabel1.Text = "...downloading file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c)
+                ToolStripStatusLabel1.Text = "...downloading file: " & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c)
                 Me.Update()
                 ' The file is saved into the local copy of the same subfolder.
-                ftpC.Download(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c), False)
-                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text.ToString & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text.ToString).TrimEnd("."c) & " successfuly downloaded!"
+                ftpC.Download(strRemoteDir & "/" & strRemoteSubDir & "/" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c), Application.StartupPath & "\Client" & iClientID & "\" & strRemoteSubDir & "\" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c), False)
+                ToolStripStatusLabel1.Text = "File:" & lvwWebFileList.CheckedItems(0).SubItems(0).Text & ("." & lvwWebFileList.CheckedItems(0).SubItems(1).Text).TrimEnd("."c) & " successfuly downloaded!"
             Catch ex As Exception
                 ToolStripStatusLabel1.Text = "File not downloaded. Error: " & ex.Message
                 ExLogger("frmWebFolder_btnFileDownload_Click", Err, ex)
